@@ -116,7 +116,7 @@ Module Module1
 
         ' Layout for part i: (i,0,0) holds the code, (i,1,0) the quantity as text and (i,1,1) the
         ' note. No other cell is written.
-        ReDim tmp_array(0 To code_list.Count - 1, 0 To 1, 0 To code_list.Count - 1)
+        ReDim tmp_array(0 To code_list.Count - 1, 0 To 1, 0 To 1)
 
         For i = 1 To code_list.Count
             code_a = code_list(i - 1)
@@ -151,7 +151,7 @@ Module Module1
         For i = 1 To code_list.Count
 
             ' If quantity is greater than zero and note exits
-            If tmp_array(i - 1, 1, 0) <> 0 And Not tmp_array(i - 1, 1, 1) Is "0" Then
+            If tmp_array(i - 1, 1, 0) <> 0 And tmp_array(i - 1, 1, 1) <> "0" Then
                 ' Each line is code, tab, quantity, tab, note, then CRLF, for example A, 2, X. A
                 ' row whose note is "0" leaves out the note column.
                 full_list = full_list & tmp_array(i - 1, 0, 0) & vbTab & tmp_array(i - 1, 1, 0) & vbTab & tmp_array(i - 1, 1, 1) & vbCrLf

@@ -57,4 +57,20 @@ Public Class OrderListTests
         Assert.Equal("held before", result.Clipboard)
     End Sub
 
+    <Fact>
+    Public Sub ListsASingleMidavanPart()
+        Dim result = RunMain("solid" & vbTab & "1" & vbTab & "0" & vbTab & "Code=MV-1" & vbTab & "Supplier=Midavan")
+
+        Assert.Equal("MV-1" & vbTab & "1" & vbCrLf, result.Clipboard)
+    End Sub
+
+    <Fact>
+    Public Sub LeavesOutANoteThatReadsZeroInTheModel()
+        Dim result = RunMain(
+            "solid" & vbTab & "1" & vbTab & "0" & vbTab & "Code=M-5" & vbTab & "Supplier=Midavan" & vbTab & "Note=0",
+            "solid" & vbTab & "2" & vbTab & "0" & vbTab & "Code=M-5" & vbTab & "Supplier=Midavan" & vbTab & "Note=0")
+
+        Assert.Equal("M-5" & vbTab & "2" & vbCrLf, result.Clipboard)
+    End Sub
+
 End Class
