@@ -334,7 +334,7 @@ Module CADErrCode
 
     ''' <summary>
     ''' The spelling picks the value: VOA_ERROR_NOT_COPLANER is 17003 and VOA_ERROR_NOT_COPLANAR is
-    ''' 17133. In the same way, NO_INTERSECTION is 17006 and NO_INTERSECTIONS is 17134.
+    ''' 17132. In the same way, NO_INTERSECTION is 17006 and NO_INTERSECTIONS is 17134.
     ''' </summary>
     Public Const VOA_ERROR_NOT_COPLANAR As Integer = VOA_ERRORS_BASE + 132
     Public Const VOA_ERROR_COPLANAR As Integer = VOA_ERRORS_BASE + 133

@@ -18,13 +18,10 @@ Module Module1
 
     Sub main()
 
-        Dim currentCultureName As String = _
-        Globalization.CultureInfo.CurrentCulture.Name
-
         ' The resource messages shown at the end are looked up in the UI culture, which is set
         ' here from the current culture's name.
         Thread.CurrentThread.CurrentUICulture = _
-            New Globalization.CultureInfo(currentCultureName)
+            New Globalization.CultureInfo(Globalization.CultureInfo.CurrentCulture.Name)
 
         Dim List_Bodys, List_Solids As New VISICAD.VISIList
         Dim myBody As New VISICAD.VISIBody
@@ -38,8 +35,6 @@ Module Module1
         Dim q1, q2 As Short
         Dim code_a As String
         Dim code_b As String
-        Dim supp_a As String
-        Dim supp_b As String
         Dim note_a As String
         Dim note_b As String
         Dim TableA_Fields As New VISICAD.VISIStringsCollection
@@ -119,11 +114,9 @@ Module Module1
         ReDim tmp_array(0 To code_list.Count - 1, 0 To 1, 0 To 1)
 
         For i = 1 To code_list.Count
-            code_a = code_list(i - 1)
-            note_a = note_list(i - 1)
-            tmp_array(i - 1, 0, 0) = code_a
+            tmp_array(i - 1, 0, 0) = code_list(i - 1)
             tmp_array(i - 1, 1, 0) = 1
-            tmp_array(i - 1, 1, 1) = note_a
+            tmp_array(i - 1, 1, 1) = note_list(i - 1)
         Next
 
         For i = 1 To code_list.Count
